@@ -1,0 +1,4 @@
+Partial Class Dev_Form1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class
