@@ -8,9 +8,9 @@ Partial Public Class Dev_Form1
   Inherits RibbonForm
 
   ''' <summary>
-  ''' This handler has no Handles clause, so it runs on load only if it is attached elsewhere.
+  ''' Loads the report header from Tab_Home when the main window opens.
   ''' </summary>
-  Private Sub Dev_Form1_Load(sender As Object, e As EventArgs)
+  Private Sub Dev_Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
     Tab_Hom_Lod()
   End Sub
 

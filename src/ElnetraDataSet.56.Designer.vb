@@ -727,4 +727,77 @@ Partial Public Class ElnetraDataSet
     <Global.System.CodeDom.Compiler.GeneratedCode("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub Tab_NshT_DakliRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_NshT_DakliRowChangeEvent)
     
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_TGREERRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_TGREERRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_TS_alPLAYRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_TS_alPLAYRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_TS_montkbRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_TS_montkbRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_T_MharhTsnefRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_T_MharhTsnefRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_chartRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_chartRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_sgl_Banwd_MsroofRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_sgl_Banwd_MsroofRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_sgl_MsroofRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_sgl_MsroofRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_sgl_SDRRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_sgl_SDRRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_sgl_WRDRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_sgl_WRDRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_sgl_asnaf_ohadRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_sgl_asnaf_ohadRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_sgl_ohadRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_sgl_ohadRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tab_teamsRowChangeEventHandler(ByVal sender As Object, ByVal e As Tab_teamsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tb_groupTeamsRowChangeEventHandler(ByVal sender As Object, ByVal e As Tb_groupTeamsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Teams_NshaTRowChangeEventHandler(ByVal sender As Object, ByVal e As Teams_NshaTRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub st_sofoofRowChangeEventHandler(ByVal sender As Object, ByVal e As st_sofoofRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub st_studentRowChangeEventHandler(ByVal sender As Object, ByVal e As st_studentRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub st_student_MgrRowChangeEventHandler(ByVal sender As Object, ByVal e As st_student_MgrRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub tab_T_FASLRowChangeEventHandler(ByVal sender As Object, ByVal e As tab_T_FASLRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub tab_T_MhrRowChangeEventHandler(ByVal sender As Object, ByVal e As tab_T_MhrRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub المهاراتRowChangeEventHandler(ByVal sender As Object, ByVal e As المهاراتRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub ج_المجالاتRowChangeEventHandler(ByVal sender As Object, ByVal e As ج_المجالاتRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub ج_توزيع_المنهجRowChangeEventHandler(ByVal sender As Object, ByVal e As ج_توزيع_المنهجRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub ج_ملف_إنجاز_المعلمRowChangeEventHandler(ByVal sender As Object, ByVal e As ج_ملف_إنجاز_المعلمRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub ج_موهبةRowChangeEventHandler(ByVal sender As Object, ByVal e As ج_موهبةRowChangeEvent)
+    
 End Class

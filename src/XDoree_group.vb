@@ -1,0 +1,3 @@
+Public Class XDoree_group
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_Bakup
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_Data_Studnet_mg
+
+End Class

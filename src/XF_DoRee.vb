@@ -1,0 +1,3 @@
+Public Class XF_DoRee
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_Doree_Teams
+
+End Class

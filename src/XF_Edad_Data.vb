@@ -1,0 +1,3 @@
+Public Class XF_Edad_Data
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_GM_AddStudent_mg
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_GM_Print
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_GM_photStudent
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_KoTA_F1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_KoTA_F2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_KshF_Mgr
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_MONTKB_Print
+
+End Class

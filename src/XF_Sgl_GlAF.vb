@@ -1,0 +1,3 @@
+Public Class XF_Sgl_GlAF
+
+End Class

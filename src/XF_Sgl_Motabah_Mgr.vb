@@ -1,0 +1,3 @@
+Public Class XF_Sgl_Motabah_Mgr
+
+End Class

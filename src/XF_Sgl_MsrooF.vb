@@ -1,0 +1,3 @@
+Public Class XF_Sgl_MsrooF
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_Shroot_Doree
+
+End Class

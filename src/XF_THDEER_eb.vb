@@ -1,0 +1,3 @@
+Public Class XF_THDEER_eb
+
+End Class

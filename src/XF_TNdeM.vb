@@ -1,0 +1,3 @@
+Public Class XF_TNdeM
+
+End Class

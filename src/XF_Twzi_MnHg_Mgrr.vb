@@ -1,0 +1,3 @@
+Public Class XF_Twzi_MnHg_Mgrr
+
+End Class

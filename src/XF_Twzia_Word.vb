@@ -1,0 +1,3 @@
+Public Class XF_Twzia_Word
+
+End Class

@@ -1,0 +1,3 @@
+Public Class XF_import_student_mg
+
+End Class
