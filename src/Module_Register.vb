@@ -1,0 +1,68 @@
+Imports System.Data.OleDb
+
+Module Module_Register
+    ''' <summary>
+    ''' A plain register: the rows of one table in a grid whose own cells add, edit and delete rows.
+    ''' Lod_Register fills the grid; values bind to the ? marks of Sql in order.
+    ''' </summary>
+    Public Sub Lod_Register(ByVal grid As DataGridView, ByVal Sql As String, ByVal cn As String, ByVal ParamArray values() As Object)
+        Try
+            Dim tbl As New DataTable
+            Dim dA As New OleDbDataAdapter(Sql, cn)
+            For Each value As Object In values
+                dA.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
+            dA.Fill(tbl)
+            dA.Dispose()
+            grid.DataSource = tbl
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes the grid's added, edited and deleted rows back to the table, each found by its key
+    ''' column. A new row writes only the cells typed into it, so an empty key is left to the
+    ''' database, and the grid's empty new row writes nothing.
+    ''' </summary>
+    Public Sub Save_Register(ByVal grid As DataGridView, ByVal table As String, ByVal key As String, ByVal cn As OleDbConnection)
+        grid.EndEdit()
+        grid.BindingContext(grid.DataSource).EndCurrentEdit()
+        Dim tbl As DataTable = CType(grid.DataSource, DataTable)
+        Try
+            If cn.State = ConnectionState.Closed Then
+                cn.Open()
+            End If
+            For Each row As DataRow In tbl.Rows
+                Dim com As New OleDbCommand("", cn)
+                Dim names As New List(Of String)
+                If row.RowState = DataRowState.Added Or row.RowState = DataRowState.Modified Then
+                    For Each col As DataColumn In tbl.Columns
+                        If row.RowState = DataRowState.Added And IsDBNull(row(col)) Then Continue For
+                        names.Add("[" & col.ColumnName & "]")
+                        com.Parameters.AddWithValue("?", row(col))
+                    Next
+                End If
+                Select Case row.RowState
+                    Case DataRowState.Added
+                        If names.Count = 0 Then Continue For
+                        com.CommandText = "INSERT INTO [" & table & "] (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n) "?")) & ");"
+                    Case DataRowState.Modified
+                        com.CommandText = "UPDATE [" & table & "] SET " & String.Join(", ", names.Select(Function(n) n & "=?")) & " WHERE [" & key & "]=?;"
+                        com.Parameters.AddWithValue("?", row(key, DataRowVersion.Original))
+                    Case DataRowState.Deleted
+                        com.CommandText = "DELETE FROM [" & table & "] WHERE [" & key & "]=?;"
+                        com.Parameters.AddWithValue("?", row(key, DataRowVersion.Original))
+                    Case Else
+                        Continue For
+                End Select
+                com.ExecuteNonQuery()
+            Next
+            cn.Close()
+            MessageBox.Show("تم حفظ البيانات بنجاح ", "تنبية ", MessageBoxButtons.OK)
+        Catch ex As Exception
+            cn.Close()
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+End Module
