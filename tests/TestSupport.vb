@@ -34,6 +34,20 @@ Public Module TestSupport
         Return t
     End Function
 
+    ''' <summary>Writes rows straight into a test database, values bound to the ? marks in order.</summary>
+    Public Sub Execute(ByVal db As String, ByVal sql As String, ByVal ParamArray values() As Object)
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine("db", db & ".mdb"))
+            c.Open()
+            Using cmd = c.CreateCommand()
+                cmd.CommandText = sql
+                For Each value As Object In values
+                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = value})
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Runs action while every modal dialog it opens is handed to onDialog (when given) and then
     ''' closed. Returns what each said: a message box's text, or another dialog's title.
