@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class XF_KoTA_F2
-    Inherits DevExpress.XtraEditors.XtraForm
+    Inherits XF_KoTA_F1
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -23,13 +23,7 @@ Partial Class XF_KoTA_F2
         '
         'XF_KoTA_F2
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(753, 386)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "XF_KoTA_F2"
-        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "خطة الفصل الدراسي الثاني"
         Me.ResumeLayout(False)
 
