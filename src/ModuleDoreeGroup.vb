@@ -22,7 +22,7 @@ Module ModuleDoreeGroup
 
     Sub group_sub()
 
-        dt_Teams2.Rows.Clear()
+        Groups.Rows.Clear()
 
         ' GROUP BY yields each group number once, sorted; Add_groups then holds the number of
         ' groups.
@@ -43,6 +43,7 @@ Module ModuleDoreeGroup
             Dim x_2 As Integer = 0
 
             dt_Teams2.Rows.Clear()
+            count_Doree2 = Count_Table("SELECT Mobarah_id FROM Tab_DOREE_Group ;") + 1
 
             Dim cmd_DOO As New OleDbDataAdapter("SELECT *  FROM Tab_teams_group WHERE (((group_team)=" & group_team & "));", connstring_Doree)
             cmd_DOO.Fill(dt_Teams2)
