@@ -14,15 +14,4 @@ Module Module_DoreeForms
         tbl.Rows.Add(row)
         Save_Register(grid, table, key, connDoree)
     End Sub
-
-    ''' <summary>
-    ''' The delete button of the league registers: removes the grid's current row, then saves the
-    ''' register (Save_Register shows the message). The row goes through its DataRowView, since
-    ''' Rows.Remove under Mono leaves the DataRow. The form reloads its grid after either button.
-    ''' </summary>
-    Public Sub Delete_Register(ByVal grid As DataGridView, ByVal table As String, ByVal key As String)
-        If grid.CurrentRow Is Nothing Then Exit Sub
-        CType(grid.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Save_Register(grid, table, key, connDoree)
-    End Sub
 End Module

@@ -65,4 +65,14 @@ Module Module_Register
             MessageBox.Show(ex.Message)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Deletes the grid's current row and saves the register. The row goes through its DataRowView,
+    ''' since Mono's Rows.Remove leaves the DataRow of a bound grid.
+    ''' </summary>
+    Public Sub Delete_Register(ByVal grid As DataGridView, ByVal table As String, ByVal key As String, ByVal cn As OleDbConnection)
+        If grid.CurrentRow Is Nothing OrElse grid.CurrentRow.IsNewRow Then Exit Sub
+        CType(grid.CurrentRow.DataBoundItem, DataRowView).Delete()
+        Save_Register(grid, table, key, cn)
+    End Sub
 End Module

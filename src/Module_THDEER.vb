@@ -82,11 +82,7 @@ Module Module_THDEER
     End Sub
 
     Public Sub THD_Delete(ByVal grid As DataGridView, ByVal table As String)
-        If grid.CurrentRow Is Nothing Then Exit Sub
-        ' The row is deleted through the table; Mono's grid leaves the table's row when a bound
-        ' grid row is removed.
-        CType(grid.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Save_Register(grid, table, "TH_id", connT)
+        Delete_Register(grid, table, "TH_id", connT)
         THD_Lod(grid, table)
     End Sub
 End Module

@@ -52,7 +52,7 @@ Public Class XDoree_group
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Delete_Register(DataGridView1, "Tab_teams_group", "Team_id")
+        Delete_Register(DataGridView1, "Tab_teams_group", "Team_id", connDoree)
         Lod_Teams_Group()
     End Sub
 

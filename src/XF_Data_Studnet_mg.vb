@@ -15,11 +15,7 @@ Public Class XF_Data_Studnet_mg
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' The grid row goes through its bound row, which Save_Register then deletes from the table.
-        If DataGridView1.CurrentRow IsNot Nothing AndAlso Not DataGridView1.CurrentRow.IsNewRow Then
-            CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        End If
-        Save_Register(DataGridView1, "st_student_Mgr", "student_id", conn)
+        Delete_Register(DataGridView1, "st_student_Mgr", "student_id", conn)
         Lod_Student()
     End Sub
 End Class

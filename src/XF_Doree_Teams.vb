@@ -15,7 +15,7 @@ Public Class XF_Doree_Teams
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Delete_Register(DataGridView1, "Tab_teams", "Team_id")
+        Delete_Register(DataGridView1, "Tab_teams", "Team_id", connDoree)
         Lod_Teams()
     End Sub
 

@@ -39,8 +39,9 @@ Public Class XF_MyLiset
     End Sub
 
     Private Sub Button_Delete_Click(sender As Object, e As EventArgs) Handles Button_Delete.Click
-        If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.IsNewRow Then Exit Sub
-        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Button_Save_Click(sender, e)
+        Dim i As Integer = ListBox_Liset.SelectedIndex
+        If i < 0 Then Exit Sub
+        Delete_Register(DataGridView1, MyLists(i, 0), MyLists(i, 2), connT)
+        Lod_Liset()
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public Class XF_Shroot_Doree
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Delete_Register(DataGridView1, "Tab_DOREE_SHROOT", "Shroot_id")
+        Delete_Register(DataGridView1, "Tab_DOREE_SHROOT", "Shroot_id", connDoree)
         Lod_Shroot()
     End Sub
 

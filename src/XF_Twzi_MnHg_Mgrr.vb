@@ -113,8 +113,7 @@ Public Class XF_Twzi_MnHg_Mgrr
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         If MessageBox.Show("هل أنت متأكد أنك تريد حذف السجل الحالي   ", "تنبية !", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-            CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-            Save_Register(DataGridView1, "Twzia_mnhj_Mg", "Twzia_id", connT)
+            Delete_Register(DataGridView1, "Twzia_mnhj_Mg", "Twzia_id", connT)
             Lod_Twzia()
         End If
     End Sub
