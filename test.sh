@@ -3,7 +3,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build tests/Mivatra.Tests.vbproj -nologo -v q
-export MONO_IOMAP=all
+export MONO_IOMAP=all PATH="$PWD/stubs/opener:$PATH"
 set +e
 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   tests/bin/Debug/net48/Mivatra.Tests.dll -parallel none | tee /tmp/mivatra-tests.log

@@ -144,7 +144,7 @@ Public Class XF_Data_Studnet
             ' ignores it, and fields after a failing line keep their old values.
             TextStudent_id.Text = DataGridView1.Item(0, DataGridView1.SelectedRows.Item(0).Index).Value
             TextStudent_N.Text = DataGridView1.Item(1, DataGridView1.SelectedRows.Item(0).Index).Value
-            CombSAF.SelectedItem = DataGridView1.Item(2, DataGridView1.SelectedRows.Item(0).Index).Value
+            CombSAF.SelectedValue = DataGridView1.Item(2, DataGridView1.SelectedRows.Item(0).Index).Value
             TextFSL.Text = DataGridView1.Item(3, DataGridView1.SelectedRows.Item(0).Index).Value
             TextGnsyh.Text = DataGridView1.Item(4, DataGridView1.SelectedRows.Item(0).Index).Value
             DateTimePicker1.Value = DataGridView1.Item(5, DataGridView1.SelectedRows.Item(0).Index).Value

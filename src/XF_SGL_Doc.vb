@@ -8,16 +8,17 @@ Public Class XF_SGL_Doc
 
         ListBox2.Items.Clear()
         For Each newfile As String In Directory.GetFiles(Application.StartupPath & "\" & path_me)
-            ' Removing the folder prefix leaves only the part after that folder for display.
-            newfile = newfile.Replace(Application.StartupPath & "\" & path_me, "")
+            ' Removing the folder prefix leaves only the part after that folder for display. Mono
+            ' joins the name on with a "/" after the given "\", which TrimStart drops.
+            newfile = newfile.Replace(Application.StartupPath & "\" & path_me, "").TrimStart("/"c)
             ListBox2.Items.Add(newfile)
         Next
     End Sub
     Public Sub Srch_Folder(ByVal path_me As String)
 
-        ListBox2.Items.Clear()
+        ListBox1.Items.Clear()
         For Each newfile As String In Directory.GetDirectories(Application.StartupPath & "\" & path_me)
-            newfile = newfile.Replace(Application.StartupPath & "\" & path_me, "")
+            newfile = newfile.Replace(Application.StartupPath & "\" & path_me, "").TrimStart("/"c)
             ListBox1.Items.Add(newfile)
         Next
     End Sub
