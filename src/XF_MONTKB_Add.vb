@@ -1,7 +1,19 @@
 Public Class XF_MONTKB_Add
     ' XF_MONTKB_Add_mg is this form on st_student_Mgr; both work through Module_MONTKB.
+    Protected Overridable ReadOnly Property St_Table As String
+        Get
+            Return "st_student"
+        End Get
+    End Property
+
+    Protected Overridable ReadOnly Property St_Columns As String
+        Get
+            Return "Gnc, student_Date"
+        End Get
+    End Property
+
     Public Sub Lod_Students()
-        Lod_List(ListBox1, "SELECT student_id, student_Name, SAF, Gnc, student_Date FROM st_student WHERE (((SAF)=?) AND ((fsl)=?)) ORDER BY student_Name;", "student_Name", "student_id", ComboSAF.Text, ComboFsl.Text)
+        Lod_List(ListBox1, "SELECT student_id, student_Name, SAF, " & St_Columns & " FROM " & St_Table & " WHERE (((SAF)=?) AND ((fsl)=?)) ORDER BY student_Name;", "student_Name", "student_id", ComboSAF.Text, ComboFsl.Text)
     End Sub
 
     Public Sub Lod_Team()
@@ -20,11 +32,11 @@ Public Class XF_MONTKB_Add
 
     Private Sub XF_MONTKB_Add_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Lod_Montkb()
-        Lod_List(ComboSAF, "SELECT DISTINCT SAF FROM st_student ORDER BY SAF;", "SAF", "SAF")
+        Lod_List(ComboSAF, "SELECT DISTINCT SAF FROM " & St_Table & " ORDER BY SAF;", "SAF", "SAF")
     End Sub
 
     Private Sub ComboSAF_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboSAF.SelectedIndexChanged
-        Lod_List(ComboFsl, "SELECT DISTINCT fsl FROM st_student WHERE (((SAF)=?)) ORDER BY fsl;", "fsl", "fsl", ComboSAF.Text)
+        Lod_List(ComboFsl, "SELECT DISTINCT fsl FROM " & St_Table & " WHERE (((SAF)=?)) ORDER BY fsl;", "fsl", "fsl", ComboSAF.Text)
     End Sub
 
     Private Sub ComboFsl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboFsl.SelectedIndexChanged

@@ -1,50 +1,15 @@
 Public Class XF_MONTKB_Add_mg
-    ' This is XF_MONTKB_Add on st_student_Mgr, which has no nationality or birth date, so JNSYH
-    ' and Birth_1 stay empty; both work through Module_MONTKB.
-    Public Sub Lod_Students()
-        Lod_List(ListBox1, "SELECT student_id, student_Name, SAF, '' AS Gnc, '' AS student_Date FROM st_student_Mgr WHERE (((SAF)=?) AND ((fsl)=?)) ORDER BY student_Name;", "student_Name", "student_id", ComboSAF.Text, ComboFsl.Text)
-    End Sub
+    ' XF_MONTKB_Add on st_student_Mgr, which has no nationality or birth date, so JNSYH and
+    ' Birth_1 stay empty.
+    Protected Overrides ReadOnly Property St_Table As String
+        Get
+            Return "st_student_Mgr"
+        End Get
+    End Property
 
-    Public Sub Lod_Team()
-        Lod_List(ListBox2, "SELECT id_Montgb, name_stud FROM Tab_MONTGB WHERE (((name_montkb)=?)) ORDER BY name_stud;", "name_stud", "id_Montgb", ComboMontkb.Text)
-    End Sub
-
-    ''' <summary>Reloads the team and part names, keeping what is typed or picked in the boxes.</summary>
-    Public Sub Lod_Montkb()
-        Dim team As String = ComboMontkb.Text
-        Dim part As String = ComboPart.Text
-        Lod_List(ComboMontkb, "SELECT DISTINCT name_montkb FROM Tab_MONTGB;", "name_montkb", "name_montkb")
-        Lod_List(ComboPart, "SELECT DISTINCT part_montkb FROM Tab_MONTGB;", "part_montkb", "part_montkb")
-        ComboMontkb.Text = team
-        ComboPart.Text = part
-    End Sub
-
-    Private Sub XF_MONTKB_Add_mg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Lod_Montkb()
-        Lod_List(ComboSAF, "SELECT DISTINCT SAF FROM st_student_Mgr ORDER BY SAF;", "SAF", "SAF")
-    End Sub
-
-    Private Sub ComboSAF_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboSAF.SelectedIndexChanged
-        Lod_List(ComboFsl, "SELECT DISTINCT fsl FROM st_student_Mgr WHERE (((SAF)=?)) ORDER BY fsl;", "fsl", "fsl", ComboSAF.Text)
-    End Sub
-
-    Private Sub ComboFsl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboFsl.SelectedIndexChanged
-        Lod_Students()
-    End Sub
-
-    Private Sub ComboMontkb_TextChanged(sender As Object, e As EventArgs) Handles ComboMontkb.TextChanged
-        Lod_Team()
-    End Sub
-
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Add_Players(ListBox1.SelectedItems, ComboMontkb.Text, ComboPart.Text)
-        Lod_Montkb()
-        Lod_Team()
-    End Sub
-
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Remove_Players(ListBox2.SelectedItems)
-        Lod_Montkb()
-        Lod_Team()
-    End Sub
+    Protected Overrides ReadOnly Property St_Columns As String
+        Get
+            Return "'' AS Gnc, '' AS student_Date"
+        End Get
+    End Property
 End Class

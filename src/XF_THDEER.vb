@@ -1,17 +1,29 @@
 Public Class XF_THDEER
     ' Stage 2: the lesson plans of THDEER; grades, units and skills from Manhag_motawst.
+    ' XF_THDEER_eb is this form for stage 1, on Manhag_eb.
+    Protected Overridable ReadOnly Property Mrhalah As String
+        Get
+            Return "متوسط"
+        End Get
+    End Property
+
+    Protected Overridable ReadOnly Property Manhag As String
+        Get
+            Return "Manhag_motawst"
+        End Get
+    End Property
 
     Private Sub XF_THDEER_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        THD_List(ListBox_SAF, "SELECT alsaf FROM Tab_SAF WHERE Mrhalah=? ORDER BY MsLsL;", "متوسط")
+        THD_List(ListBox_SAF, "SELECT alsaf FROM Tab_SAF WHERE Mrhalah=? ORDER BY MsLsL;", Mrhalah)
         THD_Lod(DataGridView1, "THDEER")
     End Sub
 
     Private Sub ListBox_SAF_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_SAF.SelectedIndexChanged
-        THD_List(ListBox_Whdah, "SELECT DISTINCT alWHDAH FROM Manhag_motawst WHERE alSAF=? AND alWHDAH<>'';", ListBox_SAF.Text)
+        THD_List(ListBox_Whdah, "SELECT DISTINCT alWHDAH FROM " & Manhag & " WHERE alSAF=? AND alWHDAH<>'';", ListBox_SAF.Text)
     End Sub
 
     Private Sub ListBox_Whdah_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_Whdah.SelectedIndexChanged
-        THD_List(ListBox_Mharh, "SELECT alMharh FROM Manhag_motawst WHERE alSAF=? AND alWHDAH=? ORDER BY alMharh;", ListBox_SAF.Text, ListBox_Whdah.Text)
+        THD_List(ListBox_Mharh, "SELECT alMharh FROM " & Manhag & " WHERE alSAF=? AND alWHDAH=? ORDER BY alMharh;", ListBox_SAF.Text, ListBox_Whdah.Text)
     End Sub
 
     Private Sub ListBox_Mharh_DoubleClick(sender As Object, e As EventArgs) Handles ListBox_Mharh.DoubleClick
