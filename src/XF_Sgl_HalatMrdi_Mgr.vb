@@ -1,3 +1,8 @@
 Public Class XF_Sgl_HalatMrdi_Mgr
-
+    ' XF_Sgl_HalatMrdi for stage 4 (MRhalh = 4), whose students are in st_student_Mgr.
+    Protected Overrides ReadOnly Property St_Table As String
+        Get
+            Return "st_student_Mgr"
+        End Get
+    End Property
 End Class

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class XF_Sgl_Motabah_Mgr
-    Inherits DevExpress.XtraEditors.XtraForm
+    Inherits XF_Sgl_Motabah
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -25,11 +25,7 @@ Partial Class XF_Sgl_Motabah_Mgr
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(753, 386)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "XF_Sgl_Motabah_Mgr"
-        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "سجلات متابعة الطلاب"
         Me.ResumeLayout(False)
 

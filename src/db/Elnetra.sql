@@ -303,8 +303,8 @@ CREATE TABLE Tab_sgl_WRD (
   IN_tamim TEXT,
   Date_tamim TEXT,
   Egra_tamim TEXT,
-  Need_to_tamim INTEGER,
-  mhim_tamim INTEGER
+  Need_to_tamim BOOLEAN,
+  mhim_tamim BOOLEAN
 );
 
 CREATE TABLE tab_T_FASL (
@@ -425,6 +425,7 @@ CREATE TABLE "ج_ملف_إنجاز_المعلم" (
 );
 
 CREATE TABLE "ج_موهبة" (
+  "رقم" INTEGER PRIMARY KEY,
   "سجل_الطالب" TEXT,
   "الصف" TEXT,
   "الفصل" TEXT,
