@@ -35,9 +35,7 @@ Public Class XF_Sgl_HalatMrdi
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
-        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Save_Register(DataGridView1, "Tab_Halat_Mrdi", "Halah_id", conn)
+        Delete_Register(DataGridView1, "Tab_Halat_Mrdi", "Halah_id", conn)
         Lod_HalatMrdi()
     End Sub
 End Class

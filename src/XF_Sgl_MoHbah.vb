@@ -50,9 +50,7 @@ Public Class XF_Sgl_MoHbah
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
-        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Save_Register(DataGridView1, "ج_موهبة", "رقم", conn)
+        Delete_Register(DataGridView1, "ج_موهبة", "رقم", conn)
         Lod_MoHbah()
     End Sub
 End Class

@@ -24,9 +24,7 @@ Public Class XF_Sgl_MsrooF
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
-        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Save_Register(DataGridView1, "Tab_sgl_Msroof", "Msroof_id", conn)
+        Delete_Register(DataGridView1, "Tab_sgl_Msroof", "Msroof_id", conn)
         Lod_MsrooF()
     End Sub
 End Class

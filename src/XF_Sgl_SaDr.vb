@@ -19,9 +19,7 @@ Public Class XF_Sgl_SaDr
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
-        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Save_Register(DataGridView1, "Tab_sgl_SDR", "ktab_id", conn)
+        Delete_Register(DataGridView1, "Tab_sgl_SDR", "ktab_id", conn)
         Lod_SaDr()
     End Sub
 End Class
