@@ -57,7 +57,7 @@ Public Class XDoree_group
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Add_Register(DataGridView1, "Tab_teams_group", "Team_id", TxT_Name.Text, Num_Group.Value)
+        Add_Register(DataGridView1, "Tab_teams_group", "Team_id", connDoree, TxT_Name.Text, Num_Group.Value)
         Lod_Teams_Group()
         TxT_Name.Clear()
         TxT_Name.Focus()

@@ -20,7 +20,7 @@ Public Class XF_Doree_Teams
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Add_Register(DataGridView1, "Tab_teams", "Team_id", TxT_Name.Text)
+        Add_Register(DataGridView1, "Tab_teams", "Team_id", connDoree, TxT_Name.Text)
         Lod_Teams()
         TxT_Name.Clear()
         TxT_Name.Focus()

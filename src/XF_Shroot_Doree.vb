@@ -20,7 +20,7 @@ Public Class XF_Shroot_Doree
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Add_Register(DataGridView1, "Tab_DOREE_SHROOT", "Shroot_id", TxT_Shroot.Text)
+        Add_Register(DataGridView1, "Tab_DOREE_SHROOT", "Shroot_id", connDoree, TxT_Shroot.Text)
         Lod_Shroot()
         TxT_Shroot.Clear()
         TxT_Shroot.Focus()
