@@ -85,13 +85,14 @@ Public Class XF_Twzi_mot
     Sub UPDATE_table()
         Try
             Dim StrUpdet As String
-            ' The parameters are added in marker order: the three SET values first, then the three
-            ' WHERE keys. The lesson count is not part of this update.
-            StrUpdet = "UPDATE  Twzia_mnhj_mot Set  alWHDAH=?,alMharh=?,num_week=? WHERE (((alWeek)=?) AND ((alSAF)=?) AND ((Twzia_mnhj_mot.alfslDrase)=?));"
+            ' The parameters are added in marker order: the four SET values first, then the three
+            ' WHERE keys.
+            StrUpdet = "UPDATE  Twzia_mnhj_mot Set  alWHDAH=?,alMharh=?,num_week=?,add_hsah=? WHERE (((alWeek)=?) AND ((alSAF)=?) AND ((Twzia_mnhj_mot.alfslDrase)=?));"
             Dim comt = New OleDbCommand(StrUpdet, ConnModule.connT)
             comt.Parameters.AddWithValue("@alWHDAH", ListBox_Whdah.Text)
             comt.Parameters.AddWithValue("@alMharh", Text_Mharh.Text)
             comt.Parameters.AddWithValue("@num_week", ListBox_Week.SelectedValue)
+            comt.Parameters.AddWithValue("@add_hsah", TextAdd_hsas.Text)
             comt.Parameters.AddWithValue("@alWeek", ListBox_Week.Text)
             comt.Parameters.AddWithValue("@alSAF", ListBox3.Text)
             comt.Parameters.AddWithValue("@alfslDrase", ListBox1.Text)

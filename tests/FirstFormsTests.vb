@@ -190,8 +190,9 @@ Public Class FirstFormsTests
             ' The first week's row is picked and its lessons changed.
             pick(0)
             c("Text_Mharh").Text = "درس"
+            c("TextAdd_hsas").Text = "3"
             Assert.Equal({"  تم التعديل بنجاح   "}, click("Button6"))
-            Assert.Equal({"الأسبوع الأول|درس", "الأسبوع الثاني|" & lesson & vbCrLf}, Rows(grid, 4, 8))
+            Assert.Equal({"الأسبوع الأول|درس|3", "الأسبوع الثاني|" & lesson & vbCrLf & "|2"}, Rows(grid, 4, 8, 9))
             CType(c("DateTimePicker1"), DateTimePicker).Value = #9/1/2024#
             CType(c("DateTimePicker2"), DateTimePicker).Value = #9/5/2024#
             Assert.Equal({"  تم بنجاح توزيع التواريخ على الاسابيع  "}, click("Button1"))
