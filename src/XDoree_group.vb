@@ -19,7 +19,9 @@ Public Class XDoree_group
 
     ''' <summary>
     ''' Builds Tab_DOREE_Group in the order ModuleDoreeGroup's header gives: the two rounds of each
-    ''' group, then the cross-group stages 99, 100 and 101.
+    ''' group, then the cross-group stages 99, 100 and 101. The _one sub of stage 100 pairs its odd
+    ''' match with the winner of the match it has just made, which is the final, so stage 101
+    ''' follows only the even stage 100.
     ''' </summary>
     Public Sub Build_Doree_Group()
         Try
@@ -30,8 +32,12 @@ Public Class XDoree_group
                 Mgloob_DoR_2_group(row(0))
             Next
             If Odd_Stage("SELECT Mobarah_id FROM Tab_DOREE_Group WHERE doree_type2=99;") Then Mgloob_DoR_3_group_one() Else Mgloob_DoR_3_group()
-            If Odd_Stage("SELECT Mobarah_id FROM Tab_DOREE_Group WHERE doree_type2=100;") Then Mgloob_DoR_100_group_one() Else Mgloob_DoR_100_group()
-            Mgloob_DoR_101_group()
+            If Odd_Stage("SELECT Mobarah_id FROM Tab_DOREE_Group WHERE doree_type2=100;") Then
+                Mgloob_DoR_100_group_one()
+            Else
+                Mgloob_DoR_100_group()
+                Mgloob_DoR_101_group()
+            End If
             MessageBox.Show("تم عمل الدوري بنجاح ", "تنبية ", MessageBoxButtons.OK)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

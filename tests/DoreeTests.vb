@@ -98,7 +98,7 @@ Public Class DoreeTests
     Public Sub FiveGroupsTakeTheOneSubsAtTheOddStages()
         FreshDatabases()
         Assert.Equal(GroupStage(5).Concat({"16|W3|W6|3||100", "17|W9|W12|3||100", "18|W15|[  ي  ]|3||100",
-                                           "19|W16|W17|4||101", "20|W18|W19|4||101", "21|W19|W20|5||102"}), GroupBuild(5))
+                                           "19|W16|W17|4||101", "20|W18|W19|4||101"}), GroupBuild(5))
     End Sub
 
     <Fact>
