@@ -16,12 +16,7 @@ Module Module_Import
                 Dim values() As String = line.Split(","c)
                 Dim id As String = values(0).Trim
                 If id = "" Then Continue For
-                Dim found As New DataTable
-                Dim dA As New OleDbDataAdapter("SELECT student_id FROM " & Table & " WHERE (((student_id)=?));", conn)
-                dA.SelectCommand.Parameters.AddWithValue("?", id)
-                dA.Fill(found)
-                dA.Dispose()
-                If found.Rows.Count > 0 Then Continue For
+                If Found("SELECT student_id FROM " & Table & " WHERE (((student_id)=?));", id) Then Continue For
                 Dim Cmd As OleDbCommand = New OleDbCommand(insert, conn)
                 For colIdx As Integer = 0 To Columns.Length - 1
                     Cmd.Parameters.AddWithValue("?", If(colIdx < values.Length, values(colIdx).Trim, ""))

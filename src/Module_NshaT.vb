@@ -2,11 +2,11 @@ Imports System.Data.OleDb
 
 Module Module_NshaT
     ''' <summary>
-    ''' What the plan and internal-activity forms share, all on Elnetra.mdb. In each routine the
-    ''' values bind to the ? marks of the SQL in order.
+    ''' What the activity forms share, on Elnetra.mdb but for Fill_Table, which reads the database
+    ''' cn names. In each routine the values bind to the ? marks of the SQL in order.
     ''' </summary>
-    Public Sub Fill_Table(ByVal tbl As DataTable, ByVal Sql As String, ByVal values() As Object)
-        Dim dA As New OleDbDataAdapter(Sql, connString)
+    Public Sub Fill_Table(ByVal tbl As DataTable, ByVal Sql As String, ByVal cn As String, ByVal values() As Object)
+        Dim dA As New OleDbDataAdapter(Sql, cn)
         For Each value As Object In values
             dA.SelectCommand.Parameters.AddWithValue("?", value)
         Next
@@ -17,7 +17,7 @@ Module Module_NshaT
     ''' <summary>True when the query returns a row.</summary>
     Public Function Found(ByVal Sql As String, ByVal ParamArray values() As Object) As Boolean
         Dim tbl As New DataTable
-        Fill_Table(tbl, Sql, values)
+        Fill_Table(tbl, Sql, connString, values)
         Return tbl.Rows.Count > 0
     End Function
 
@@ -28,7 +28,7 @@ Module Module_NshaT
     Public Sub Lod_List(ByVal box As ListControl, ByVal Sql As String, ByVal member As String, ByVal value As String, ByVal ParamArray values() As Object)
         Try
             Dim tbl As New DataTable
-            Fill_Table(tbl, Sql, values)
+            Fill_Table(tbl, Sql, connString, values)
             box.DisplayMember = member
             box.ValueMember = value
             box.DataSource = tbl
@@ -59,8 +59,8 @@ Module Module_NshaT
         Rep_Dataset.Rows.Clear()
         Rep_Sub_Dataset.Rows.Clear()
         Try
-            Fill_Table(Rep_Dataset, Sql, values)
-            If SubSql <> "" Then Fill_Table(Rep_Sub_Dataset, SubSql, values)
+            Fill_Table(Rep_Dataset, Sql, connString, values)
+            If SubSql <> "" Then Fill_Table(Rep_Sub_Dataset, SubSql, connString, values)
             Report_V = Name_Report
             F_Printer.ShowDialog()
         Catch ex As Exception

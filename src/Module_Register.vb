@@ -8,12 +8,7 @@ Module Module_Register
     Public Sub Lod_Register(ByVal grid As DataGridView, ByVal Sql As String, ByVal cn As String, ByVal ParamArray values() As Object)
         Try
             Dim tbl As New DataTable
-            Dim dA As New OleDbDataAdapter(Sql, cn)
-            For Each value As Object In values
-                dA.SelectCommand.Parameters.AddWithValue("?", value)
-            Next
-            dA.Fill(tbl)
-            dA.Dispose()
+            Fill_Table(tbl, Sql, cn, values)
             grid.DataSource = tbl
         Catch ex As Exception
             MessageBox.Show(ex.Message)

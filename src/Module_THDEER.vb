@@ -35,12 +35,7 @@ Module Module_THDEER
     Public Sub THD_List(ByVal lb As ListControl, ByVal Sql As String, ByVal ParamArray values() As Object)
         Try
             Dim dtH As New DataTable
-            Dim daH As New OleDbDataAdapter(Sql, connStringT)
-            For Each value As Object In values
-                daH.SelectCommand.Parameters.AddWithValue("?", value)
-            Next
-            daH.Fill(dtH)
-            daH.Dispose()
+            Fill_Table(dtH, Sql, connStringT, values)
             ' The members are set first, so the first SelectedIndexChanged already reads the text.
             lb.DisplayMember = dtH.Columns(dtH.Columns.Count - 1).ColumnName
             lb.ValueMember = dtH.Columns(0).ColumnName

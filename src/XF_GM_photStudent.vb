@@ -18,7 +18,7 @@ Public Class XF_GM_photStudent
         If ListBox2.SelectedValue Is Nothing Then Exit Sub
         Try
             Dim tbl As New DataTable
-            Fill_Table(tbl, "SELECT Image_1 FROM Tab_LIGAN WHERE (((ID_student)=?) AND ((name_LgNh)=?));", New Object() {ListBox2.SelectedValue.ToString, ListBox1.Text})
+            Fill_Table(tbl, "SELECT Image_1 FROM Tab_LIGAN WHERE (((ID_student)=?) AND ((name_LgNh)=?));", connString, New Object() {ListBox2.SelectedValue.ToString, ListBox1.Text})
             If tbl.Rows.Count > 0 AndAlso (tbl.Rows(0)(0) & "").Trim <> "" Then PictureBox1.ImageLocation = (tbl.Rows(0)(0) & "").Trim
         Catch ex As Exception
             MessageBox.Show(ex.Message)
