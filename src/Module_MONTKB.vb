@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 Module Module_MONTKB
     ' What XF_MONTKB_Add and its twin XF_MONTKB_Add_mg share (they differ only in the student
     ' table they read); their lists are filled with Module_NshaT.Lod_List.
@@ -17,19 +15,13 @@ Module Module_MONTKB
         End If
         If students.Count = 0 Then Exit Sub
         Try
-            If conn.State = ConnectionState.Closed Then conn.Open()
             For Each st As DataRowView In students
                 If Found("SELECT id_Montgb FROM Tab_MONTGB WHERE (((ID_student)=?) AND ((name_montkb)=?));", st("student_id"), team) Then Continue For
-                Dim Cmd As New OleDbCommand("INSERT INTO Tab_MONTGB (ID_student, name_stud, al_SAF, name_montkb, part_montkb, JNSYH, Birth_1, Image_1) VALUES (?,?,?,?,?,?,?,'');", conn)
-                For Each v As Object In {st("student_id"), st("student_Name"), st("SAF"), team, part, st("Gnc"), st("student_Date")}
-                    Cmd.Parameters.AddWithValue("?", v)
-                Next
-                Cmd.ExecuteNonQuery()
+                Exec_NshaT("INSERT INTO Tab_MONTGB (ID_student, name_stud, al_SAF, name_montkb, part_montkb, JNSYH, Birth_1, Image_1) VALUES (?,?,?,?,?,?,?,'');",
+                           st("student_id"), st("student_Name"), st("SAF"), team, part, st("Gnc"), st("student_Date"))
             Next
-            conn.Close()
             MessageBox.Show("تم حفظ البيانات بنجاح ", "تنبية ", MessageBoxButtons.OK)
         Catch ex As Exception
-            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -38,16 +30,11 @@ Module Module_MONTKB
     Public Sub Remove_Players(ByVal players As IList)
         If players.Count = 0 Then Exit Sub
         Try
-            If conn.State = ConnectionState.Closed Then conn.Open()
             For Each pl As DataRowView In players
-                Dim Cmd As New OleDbCommand("DELETE FROM Tab_MONTGB WHERE (((id_Montgb)=?));", conn)
-                Cmd.Parameters.AddWithValue("?", pl("id_Montgb"))
-                Cmd.ExecuteNonQuery()
+                Exec_NshaT("DELETE FROM Tab_MONTGB WHERE (((id_Montgb)=?));", pl("id_Montgb"))
             Next
-            conn.Close()
             MessageBox.Show("تم حذف البيانات بنجاح ", "تنبية ", MessageBoxButtons.OK)
         Catch ex As Exception
-            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
