@@ -201,6 +201,7 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
         Public Sub New()
             Dock = DockStyle.Top
+            Multiline = True
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
