@@ -26,6 +26,7 @@ Partial Class XF_Data_Studnet_mg
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -59,6 +60,7 @@ Partial Class XF_Data_Studnet_mg
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4})
         Me.DataGridView1.Location = New System.Drawing.Point(12, 12)
@@ -69,7 +71,7 @@ Partial Class XF_Data_Studnet_mg
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.Button1.Location = New System.Drawing.Point(641, 335)
+        Me.Button1.Location = New System.Drawing.Point(535, 335)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(100, 36)
         Me.Button1.TabIndex = 1
@@ -81,18 +83,29 @@ Partial Class XF_Data_Studnet_mg
         Me.Button2.BackColor = System.Drawing.Color.Red
         Me.Button2.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.Button2.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.Button2.Location = New System.Drawing.Point(535, 335)
+        Me.Button2.Location = New System.Drawing.Point(429, 335)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(100, 36)
         Me.Button2.TabIndex = 2
         Me.Button2.Text = "حذف"
         Me.Button2.UseVisualStyleBackColor = False
         '
+        'Button3
+        '
+        Me.Button3.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button3.Location = New System.Drawing.Point(641, 335)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(100, 36)
+        Me.Button3.TabIndex = 8
+        Me.Button3.Text = "إضافة"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
         'XF_Data_Studnet_mg
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(753, 386)
+        Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DataGridView1)
@@ -112,4 +125,5 @@ Partial Class XF_Data_Studnet_mg
     Friend WithEvents DataGridView1 As DataGridView
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
 End Class

@@ -9,7 +9,20 @@ Public Class XF_Data_Studnet_mg
         Lod_Student()
     End Sub
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Add_Row(DataGridView1, Nothing)
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' As in XF_Data_Studnet, a new student whose id is stored already is not written.
+        DataGridView1.EndEdit()
+        DataGridView1.BindingContext(DataGridView1.DataSource).EndCurrentEdit()
+        For Each row As DataRow In CType(DataGridView1.DataSource, DataTable).Select("", "", DataViewRowState.Added)
+            If Found("SELECT student_id FROM st_student_Mgr WHERE (((student_id)=?));", row("student_id") & "") Then
+                MessageBox.Show("عفوا هذا الطالب موجود مسبقا يمكنك تحديث بياناته فقط  ", "تنبية ", MessageBoxButtons.OK)
+                row.Delete()
+            End If
+        Next
         Save_Register(DataGridView1, "st_student_Mgr", "student_id", conn)
         Lod_Student()
     End Sub

@@ -17,6 +17,8 @@ Public Class XF_GM_AddStudent
     End Sub
     Public Sub Lod_Students()
         Lod_List(ListBox1, "SELECT student_id, student_Name, SAF FROM " & St_Table & " WHERE (((SAF)=?) AND ((fsl)=?)) ORDER BY student_Name;", "student_Name", "student_id", CombSAF.Text, ComboFsl.Text)
+        ' As with the members: only the students the user picks are added.
+        ListBox1.ClearSelected()
     End Sub
     Public Sub Lod_Gmah()
         Lod_List(ComboGmah, "SELECT Name_Gmah FROM Tab_GMAH ORDER BY Name_Gmah;", "Name_Gmah", "Name_Gmah")

@@ -31,11 +31,13 @@ Partial Class XF_KoTA_F1
         Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7, Me.Column8, Me.Column9})
         Me.DataGridView1.Location = New System.Drawing.Point(12, 12)
@@ -109,7 +111,7 @@ Partial Class XF_KoTA_F1
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold)
-        Me.Button1.Location = New System.Drawing.Point(884, 462)
+        Me.Button1.Location = New System.Drawing.Point(750, 462)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(128, 33)
         Me.Button1.TabIndex = 1
@@ -121,18 +123,29 @@ Partial Class XF_KoTA_F1
         Me.Button2.BackColor = System.Drawing.Color.Red
         Me.Button2.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold)
         Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(718, 462)
+        Me.Button2.Location = New System.Drawing.Point(584, 462)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 33)
         Me.Button2.TabIndex = 2
         Me.Button2.Text = "حذف السطر المحدد"
         Me.Button2.UseVisualStyleBackColor = False
         '
+        'Button3
+        '
+        Me.Button3.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.Button3.Location = New System.Drawing.Point(884, 462)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(128, 33)
+        Me.Button3.TabIndex = 8
+        Me.Button3.Text = "إضافة"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
         'XF_KoTA_F1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1024, 507)
+        Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DataGridView1)
@@ -158,4 +171,5 @@ Partial Class XF_KoTA_F1
     Friend WithEvents Column9 As DataGridViewTextBoxColumn
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
 End Class

@@ -14,8 +14,8 @@ Public Class XF_KoTA_F1
     End Sub
 
     ''' <summary>
-    ''' Each row typed into the grid gets this form's term before Save_Register writes it. The
-    ''' grid's new row, once committed, stays empty, so Save_Register still writes nothing for it.
+    ''' Each row typed into the grid gets this form's term before Save_Register writes it. A row
+    ''' added through إضافة and left empty stays empty, so Save_Register writes nothing for it.
     ''' </summary>
     Public Sub Save_KoTA()
         DataGridView1.EndEdit()
@@ -33,14 +33,16 @@ Public Class XF_KoTA_F1
         Lod_KoTA()
     End Sub
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Add_Row(DataGridView1, Nothing)
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Save_KoTA()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.IsNewRow Then Exit Sub
-        ' Through the row's data: Mono's Rows.Remove leaves the DataRow undeleted.
-        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        Save_KoTA()
+        Delete_Register(DataGridView1, "Tab_KOTAH", "kotah_id", conn)
+        Lod_KoTA()
     End Sub
 End Class

@@ -124,6 +124,7 @@ Partial Class XF_MONTKB_photo
         Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox1.TabIndex = 29
         Me.PictureBox1.TabStop = False
+        Me.PictureBox1.WaitOnLoad = True
         '
         'XF_MONTKB_photo
         '

@@ -27,6 +27,7 @@ Partial Class XF_MyLiset
         Me.Button_Save = New System.Windows.Forms.Button()
         Me.Button_Delete = New System.Windows.Forms.Button()
         Me.Button_Ok = New System.Windows.Forms.Button()
+        Me.Button_Add = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -73,6 +74,7 @@ Partial Class XF_MyLiset
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(325, 41)
         Me.DataGridView1.Name = "DataGridView1"
@@ -82,9 +84,9 @@ Partial Class XF_MyLiset
         'Button_Save
         '
         Me.Button_Save.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.Button_Save.Location = New System.Drawing.Point(489, 342)
+        Me.Button_Save.Location = New System.Drawing.Point(419, 342)
         Me.Button_Save.Name = "Button_Save"
-        Me.Button_Save.Size = New System.Drawing.Size(112, 30)
+        Me.Button_Save.Size = New System.Drawing.Size(88, 30)
         Me.Button_Save.TabIndex = 5
         Me.Button_Save.Text = "حفظ"
         Me.Button_Save.UseVisualStyleBackColor = True
@@ -96,7 +98,7 @@ Partial Class XF_MyLiset
         Me.Button_Delete.ForeColor = System.Drawing.SystemColors.ButtonHighlight
         Me.Button_Delete.Location = New System.Drawing.Point(325, 342)
         Me.Button_Delete.Name = "Button_Delete"
-        Me.Button_Delete.Size = New System.Drawing.Size(112, 30)
+        Me.Button_Delete.Size = New System.Drawing.Size(88, 30)
         Me.Button_Delete.TabIndex = 6
         Me.Button_Delete.Text = "حذف"
         Me.Button_Delete.UseVisualStyleBackColor = False
@@ -112,11 +114,22 @@ Partial Class XF_MyLiset
         Me.Button_Ok.Text = "اختيار"
         Me.Button_Ok.UseVisualStyleBackColor = True
         '
+        'Button_Add
+        '
+        Me.Button_Add.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.Button_Add.Location = New System.Drawing.Point(513, 342)
+        Me.Button_Add.Name = "Button_Add"
+        Me.Button_Add.Size = New System.Drawing.Size(88, 30)
+        Me.Button_Add.TabIndex = 8
+        Me.Button_Add.Text = "إضافة"
+        Me.Button_Add.UseVisualStyleBackColor = True
+        '
         'XF_MyLiset
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(753, 386)
+        Me.Controls.Add(Me.Button_Add)
         Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.ListBox_Liset)
         Me.Controls.Add(Me.Label1)
@@ -142,4 +155,5 @@ Partial Class XF_MyLiset
     Friend WithEvents Button_Save As Button
     Friend WithEvents Button_Delete As Button
     Friend WithEvents Button_Ok As Button
+    Friend WithEvents Button_Add As Button
 End Class

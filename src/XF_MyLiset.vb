@@ -31,6 +31,10 @@ Public Class XF_MyLiset
         Lod_Liset()
     End Sub
 
+    Private Sub Button_Add_Click(sender As Object, e As EventArgs) Handles Button_Add.Click
+        Add_Row(DataGridView1, Nothing)
+    End Sub
+
     Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
         Dim i As Integer = ListBox_Liset.SelectedIndex
         If i < 0 Then Exit Sub

@@ -111,7 +111,10 @@ Public Class XF_Twzi_MnHg_Mgrr
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
+        If DataGridView1.SelectedRows.Count = 0 Then
+            MessageBox.Show("يجب تحديد السجل المراد حذفه", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
+            Exit Sub
+        End If
         If MessageBox.Show("هل أنت متأكد أنك تريد حذف السجل الحالي   ", "تنبية !", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
             Delete_Register(DataGridView1, "Twzia_mnhj_Mg", "Twzia_id", connT)
             Lod_Twzia()

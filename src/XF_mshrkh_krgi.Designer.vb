@@ -24,6 +24,7 @@ Partial Class XF_mshrkh_krgi
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -40,6 +41,7 @@ Partial Class XF_mshrkh_krgi
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 45)
         Me.DataGridView1.Name = "DataGridView1"
@@ -49,7 +51,7 @@ Partial Class XF_mshrkh_krgi
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold)
-        Me.Button1.Location = New System.Drawing.Point(844, 455)
+        Me.Button1.Location = New System.Drawing.Point(710, 455)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(128, 33)
         Me.Button1.TabIndex = 2
@@ -61,7 +63,7 @@ Partial Class XF_mshrkh_krgi
         Me.Button2.BackColor = System.Drawing.Color.Red
         Me.Button2.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold)
         Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(710, 455)
+        Me.Button2.Location = New System.Drawing.Point(576, 455)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(128, 33)
         Me.Button2.TabIndex = 3
@@ -82,11 +84,22 @@ Partial Class XF_mshrkh_krgi
         '
         Me.OpenFileDialog1.Filter = "صور|*.jpg;*.jpeg;*.png;*.bmp;*.gif"
         '
+        'Button4
+        '
+        Me.Button4.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.Button4.Location = New System.Drawing.Point(844, 455)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(128, 33)
+        Me.Button4.TabIndex = 8
+        Me.Button4.Text = "إضافة"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
         'XF_mshrkh_krgi
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(984, 500)
+        Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Button1)
@@ -108,4 +121,5 @@ Partial Class XF_mshrkh_krgi
     Friend WithEvents Button2 As Button
     Friend WithEvents Button3 As Button
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents Button4 As Button
 End Class

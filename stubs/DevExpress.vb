@@ -213,8 +213,10 @@ Namespace Global.DevExpress.XtraBars.Ribbon
                 Dim tab As New TabPage(page.Text)
                 Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
                 For Each group As RibbonPageGroup In page.Groups
-                    Dim box As New GroupBox With {.Text = group.Text, .AutoSize = True}
-                    Dim buttons As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True}
+                    ' The caption sets the group's least width; its buttons stand in one row under it.
+                    Dim box As New GroupBox With {.Text = group.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink,
+                        .MinimumSize = New Size(TextRenderer.MeasureText(group.Text, Font).Width + 16, 0)}
+                    Dim buttons As New FlowLayoutPanel With {.Location = New Point(3, Font.Height + 4), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False}
                     For Each item As BarItem In group.ItemLinks
                         Dim button As New Button With {.Text = item.Caption, .AutoSize = True, .Tag = item}
                         AddHandler button.Click, Sub() item.PerformClick()
@@ -226,6 +228,16 @@ Namespace Global.DevExpress.XtraBars.Ribbon
                 tab.Controls.Add(flow)
                 TabPages.Add(tab)
             Next
+        End Sub
+
+        ''' <summary>The ribbon is as tall as its fullest page needs, so no page scrolls.</summary>
+        Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            Dim need As Integer = 0
+            For Each tab As TabPage In TabPages
+                need = Math.Max(need, tab.Controls(0).GetPreferredSize(New Size(DisplayRectangle.Width, 0)).Height)
+            Next
+            If need > 0 And Height - DisplayRectangle.Height + need <> Height Then Height = Height - DisplayRectangle.Height + need
         End Sub
     End Class
 

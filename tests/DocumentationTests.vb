@@ -12,21 +12,24 @@ Public Class DocumentationTests
     End Function
 
     <Fact>
-    Public Sub AddReportToProgKeepsATypedReportWithItsImageAndDeletesIt()
+    Public Sub AddReportToProgKeepsAddedReportsWithAnImageAndDeletesOne()
         FreshDatabases()
         Dim img As String = Image("p1.jpg")
         Dim f As New XF_AddReportToProg
         f.Show()
         Try
             Dim g As DataGridView = f.DataGridView1
-            ' A click into the grid's last row begins a new row; the user types into it and picks a photo.
-            g.CurrentCell = g(1, 0)
+            ' Two reports added with إضافة; the user types into each and picks a photo for the first.
+            f.Button4.PerformClick()
             g(1, 0).Value = "2024/01/10"
             g(2, 0).Value = "يوم رياضي"
             g.CurrentCell = g(7, 0)
             Put_ImgPath(g, img)
+            f.Button4.PerformClick()
+            g.CurrentRow.Cells(2).Value = "مسابقة"
             Assert.Equal({Saved}, Dialogs(Sub() f.Button1.PerformClick()))
             Assert.Equal({"2024/01/10", "يوم رياضي", img}, Query("Elnetra", "SELECT Date_Tgreer, sub_Tgreer, Imge1_Tgreer FROM Tab_TGREER;").Rows(0).ItemArray.Select(Function(v) CStr(v)))
+            Assert.Equal({"يوم رياضي", "مسابقة"}, g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)))
         Finally
             f.Close()
         End Try
@@ -38,7 +41,7 @@ Public Class DocumentationTests
             Assert.Equal({"2024/01/10", "يوم رياضي", img}, {g(1, 0).Value, g(2, 0).Value, g(7, 0).Value})
             g.CurrentCell = g(2, 0)
             Assert.Equal({Saved}, Dialogs(Sub() f.Button2.PerformClick()))
-            Assert.Equal(0, Query("Elnetra", "SELECT * FROM Tab_TGREER;").Rows.Count)
+            Assert.Equal("مسابقة", Query("Elnetra", "SELECT sub_Tgreer FROM Tab_TGREER;").Rows.Cast(Of DataRow).Single()(0))
         Finally
             f.Close()
         End Try
@@ -47,12 +50,14 @@ Public Class DocumentationTests
     <Fact>
     Public Sub MshrkhKrgiPutsAPickedImageOnlyIntoAnImageCellAndKeepsTheEdit()
         FreshDatabases()
-        Query("Elnetra", "INSERT INTO Tab_Out_mshRkh (prog, Date_prog) VALUES ('بطولة المنطقة', '2024/02/01');")
         Dim img As String = Image("p2.jpg")
         Dim f As New XF_mshrkh_krgi
         f.Show()
         Try
             Dim g As DataGridView = f.DataGridView1
+            f.Button4.PerformClick()
+            g(1, 0).Value = "بطولة المنطقة"
+            g(3, 0).Value = "2024/02/01"
             g(4, 0).Value = "المركز الأول"
             g.CurrentCell = g(3, 0)
             Assert.Equal({"حدد خانة الصورة في السجل أولاً"}, Dialogs(Sub() Put_ImgPath(g, img)))

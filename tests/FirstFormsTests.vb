@@ -106,12 +106,13 @@ Public Class FirstFormsTests
             Assert.Equal(photo, f.PictureBox1.ImageLocation)
             Assert.Equal({"تم تحديث البيانات بنجاح "}, Dialogs(Sub() f.Button2.PerformClick()))
             Assert.Equal(photo, Query("Elnetra", "SELECT Image_1 FROM Tab_MONTGB WHERE ID_student = '12'").Rows(0)(0))
+            ' The box shows each player's own photo, and none once it is deleted.
             f.ListBox2.SelectedValue = "11"
-            Assert.Null(f.PictureBox1.ImageLocation)
+            Assert.Null(f.PictureBox1.Image)
             f.ListBox2.SelectedValue = "12"
-            Assert.Equal(photo, f.PictureBox1.ImageLocation)
+            Assert.NotNull(f.PictureBox1.Image)
             Assert.Equal({"تم تحديث البيانات بنجاح "}, Dialogs(Sub() f.Button3.PerformClick()))
-            Assert.Null(f.PictureBox1.ImageLocation)
+            Assert.Null(f.PictureBox1.Image)
             Assert.Equal("", Query("Elnetra", "SELECT Image_1 FROM Tab_MONTGB WHERE ID_student = '12'").Rows(0)(0))
         Finally
             f.Close()

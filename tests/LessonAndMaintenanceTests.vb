@@ -9,11 +9,16 @@ Public Class LessonAndMaintenanceTests
         Dim lists As XF_MyLiset = Global.Mivatra.My.MyProject.Forms.XF_MyLiset
         Dim lesson As XF_THDEER = Global.Mivatra.My.MyProject.Forms.XF_THDEER
         Try
-            ' An item typed into the tools list.
+            ' Two items added to the tools list with إضافة, each typed into its row.
             lists.Show()
             lists.ListBox_Liset.SelectedIndex = 0
-            CType(lists.DataGridView1.DataSource, DataTable).Rows.Add(Nothing, "أقماع")
+            For Each item As String In {"أقماع", "صافرة"}
+                lists.Button_Add.PerformClick()
+                lists.DataGridView1.CurrentRow.Cells(1).Value = item
+            Next
             Dialogs(Sub() lists.Button_Save.PerformClick())
+            Assert.Equal({"أقماع", "صافرة"}, lists.ListBox1.Items.Cast(Of String))
+            Assert.Equal(2, lists.DataGridView1.Rows.Count)
             lists.Close()
             lesson.Show()
             lesson.Text_Tools_th.Text = "كرات"
@@ -30,9 +35,51 @@ Public Class LessonAndMaintenanceTests
             Dim saved As DataTable = Query("THD", "SELECT Tools_th FROM THDEER")
             Assert.Equal("كرات أقماع", saved.Rows(0)("Tools_th"))
             Assert.Equal(1, lesson.DataGridView1.Rows.Count)
+            lesson.Close()
+
+            ' Deleting every item leaves the list empty, with no error.
+            lists = Global.Mivatra.My.MyProject.Forms.XF_MyLiset
+            lists.Show()
+            For k = 1 To 2
+                lists.DataGridView1.CurrentCell = lists.DataGridView1(1, 0)
+                Assert.Equal({"تم حفظ البيانات بنجاح "}, Dialogs(Sub() lists.Button_Delete.PerformClick()))
+            Next
+            Assert.Equal(0, lists.DataGridView1.Rows.Count)
+            Assert.Empty(lists.ListBox1.Items)
+            Assert.Equal(0, Query("THD", "SELECT * FROM TH_Tools").Rows.Count)
         Finally
             lesson.Close()
             lists.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EveryGradeOffersUnitsAndTheirSkills()
+        FreshDatabases()
+        For Each f As Form In {Global.Mivatra.My.MyProject.Forms.XF_Twzi_ebt, Global.Mivatra.My.MyProject.Forms.XF_Twzi_mot}
+            Dim c As Func(Of String, ListBox) = Function(name) CType(f.Controls.Find(name, True).Single(), ListBox)
+            f.Show()
+            Try
+                Assert.NotEmpty(c("ListBox3").Items)
+                For Each grade As DataRowView In c("ListBox3").Items.Cast(Of DataRowView).ToList()
+                    c("ListBox3").Text = CStr(grade("alsaf"))
+                    Assert.NotEmpty(c("ListBox_Whdah").Items)
+                    c("ListBox_Whdah").SelectedIndex = 0
+                    Assert.Equal(2, c("ListBox_Mharh").Items.Count)
+                Next
+            Finally
+                f.Close()
+            End Try
+        Next
+        ' Stage 4 has no grades: its units and their skills.
+        Dim mg As New XF_THDEER_Mg
+        mg.Show()
+        Try
+            Assert.NotEmpty(mg.ListBox_Whdah.Items)
+            mg.ListBox_Whdah.SelectedIndex = 0
+            Assert.Equal(2, mg.ListBox_Mharh.Items.Count)
+        Finally
+            mg.Close()
         End Try
     End Sub
 
@@ -42,6 +89,7 @@ Public Class LessonAndMaintenanceTests
         Dim f As XF_Twzi_MnHg_Mgrr = Global.Mivatra.My.MyProject.Forms.XF_Twzi_MnHg_Mgrr
         f.Show()
         Try
+            Assert.Equal({"يجب تحديد السجل المراد حذفه"}, Dialogs(Sub() f.Button5.PerformClick()))
             f.ComboBox_SAF.Text = "الأول ثانوي"
             f.ListBox_Week.SelectedIndex = 1
             f.Text_W1.Text = "كرة اليد"

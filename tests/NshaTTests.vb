@@ -26,20 +26,22 @@ Public Class NshaTTests
         f2.Show()
         Try
             For Each f As XF_KoTA_F1 In {f1, f2}
-                ' Typed into the grid's new row, the only row while the term has none.
-                Assert.True(f.DataGridView1.Rows(0).IsNewRow)
-                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
-                f.DataGridView1.Rows(0).Cells(0).Value = f.Text
+                ' Two rows added with إضافة, each typed into.
+                For Each prog As String In {f.Text, "مسابقة"}
+                    f.Button3.PerformClick()
+                    f.DataGridView1.CurrentRow.Cells(0).Value = prog
+                Next
                 Assert.Contains(Saved, Dialogs(Sub() f.Button1.PerformClick()))
+                Assert.Equal({f.Text, "مسابقة"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(g) CStr(g.Cells(0).Value)))
             Next
             Dim rows As DataTable = Query("Elnetra", "SELECT fsl_drase, N_prog FROM Tab_KOTAH ORDER BY kotah_id")
             Assert.Equal({"الفصل الدراسي الأول", f1.Text, "الفصل الدراسي الثاني", f2.Text},
-                         {CStr(rows.Rows(0)(0)), CStr(rows.Rows(0)(1)), CStr(rows.Rows(1)(0)), CStr(rows.Rows(1)(1))})
-            Assert.Equal(1, f1.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(g) Not g.IsNewRow))
+                         {CStr(rows.Rows(0)(0)), CStr(rows.Rows(0)(1)), CStr(rows.Rows(2)(0)), CStr(rows.Rows(2)(1))})
 
             f1.DataGridView1.CurrentCell = f1.DataGridView1.Rows(0).Cells(0)
             Dialogs(Sub() f1.Button2.PerformClick())
-            Assert.Equal("الفصل الدراسي الثاني", Query("Elnetra", "SELECT fsl_drase FROM Tab_KOTAH").Rows.Cast(Of DataRow).Single()(0))
+            Assert.Equal({"مسابقة", f2.Text, "مسابقة"}, Query("Elnetra", "SELECT N_prog FROM Tab_KOTAH ORDER BY kotah_id").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+            Assert.Equal(1, f1.DataGridView1.Rows.Count)
         Finally
             f1.Close()
             f2.Close()
@@ -58,6 +60,9 @@ Public Class NshaTTests
             Assert.Equal(2, f.ListBox1.Items.Count)
             f.ComboGmah.Text = "جماعة الكشافة"
             f.ComboMhmah.Text = "رئيس"
+            ' With no student picked, nobody is added.
+            Assert.Equal({"حدد الجماعة والطلاب أولا"}, Dialogs(Sub() f.Button1.PerformClick()))
+            Assert.Equal(0, Query("Elnetra", "SELECT * FROM Tab_LIGAN").Rows.Count)
             f.ListBox1.SetSelected(0, True)
             f.ListBox1.SetSelected(1, True)
             Assert.Contains(Saved, Dialogs(Sub() f.Button1.PerformClick()))
@@ -87,7 +92,7 @@ Public Class NshaTTests
         add.Show()
         kshf.Show()
         Try
-            Assert.Equal("مازن", add.ListBox1.Text)
+            Assert.Equal("مازن", CType(add.ListBox1.Items(0), DataRowView)("student_Name"))
             Dim text As String = Printed(Sub() kshf.Button1.PerformClick())
             Assert.Contains("مازن", text)
             Assert.DoesNotContain("أحمد", text)
@@ -100,22 +105,25 @@ Public Class NshaTTests
     <Fact>
     Public Sub PhotStudentSavesAndRemovesTheMembersPhotoPath()
         FreshDatabases()
-        Seed("INSERT INTO Tab_LIGAN (ID_student, name_stud, name_LgNh) VALUES ('1','أحمد','الكشافة'), ('2','خالد','الكشافة')")
         Dim photo As String = Path.Combine(Environment.CurrentDirectory, "1.png")
         Using b As New Bitmap(4, 4)
             b.Save(photo)
         End Using
+        Execute("Elnetra", "INSERT INTO Tab_LIGAN (ID_student, name_stud, name_LgNh, Image_1) VALUES ('1','أحمد','الكشافة',?), ('2','خالد','الكشافة',NULL)", photo)
         Dim f As New XF_GM_photStudent
-        f.Show()
         Try
+            ' The first member's photo shows as the form opens, with no error.
+            Assert.Empty(Dialogs(Sub() f.Show()))
+            Assert.NotNull(f.PictureBox1.Image)
             f.ListBox2.SelectedValue = "2"
+            Assert.Null(f.PictureBox1.Image)
             Assert.Contains("تم تحديث البيانات بنجاح ", Dialogs(Sub() f.Update_IMge(photo)))
-            Assert.Equal(photo, f.PictureBox1.ImageLocation)
-            Assert.Equal({"", photo}, Query("Elnetra", "SELECT ifnull(Image_1,'') FROM Tab_LIGAN ORDER BY ID_student").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+            Assert.NotNull(f.PictureBox1.Image)
+            Assert.Equal({photo, photo}, Query("Elnetra", "SELECT Image_1 FROM Tab_LIGAN ORDER BY ID_student").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
 
             Dialogs(Sub() f.Button3.PerformClick())
             Assert.Equal("", Query("Elnetra", "SELECT Image_1 FROM Tab_LIGAN WHERE ID_student = '2'").Rows(0)(0))
-            Assert.Null(f.PictureBox1.ImageLocation)
+            Assert.Null(f.PictureBox1.Image)
         Finally
             f.Close()
         End Try

@@ -34,8 +34,9 @@ Public Class RecordsTests
         f.Show()
         Try
             Dim grid As DataGridView = f.DataGridView1
-            f.Button1.PerformClick()
-            grid.CurrentRow.Cells("Column1").Value = "كرة قدم"
+            ' The item is picked from the shipped list.
+            f.DataGridView2.CurrentCell = f.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "كرة قدم").Cells(0)
+            f.Button4.PerformClick()
             grid.CurrentRow.Cells("Column2").Value = 10
             grid.Rows(0).Cells("Column6").Value = "ممزقة"
             Assert.Equal({"تم حفظ البيانات بنجاح "}, Dialogs(Sub() f.Button2.PerformClick()))
@@ -46,6 +47,10 @@ Public Class RecordsTests
         Finally
             f.Close()
         End Try
+        Using m As New XF_Sgl_MsrooF
+            m.Show()
+            Assert.NotEmpty(m.DataGridView2.Rows)
+        End Using
     End Sub
 
     <Fact>

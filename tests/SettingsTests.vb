@@ -64,13 +64,25 @@ Public Class SettingsTests
             f.Show()
             Assert.Equal("سالم", f.DataGridView1.Rows(0).Cells(1).Value)
             f.DataGridView1.Rows(0).Cells(1).Value = "سالم محمد"
-            CType(f.DataGridView1.DataSource, DataTable).Rows.Add("202", "فهد", "الثاني ثانوي", "1")
-            Dialogs(Sub() f.Button1.PerformClick())
-            Assert.Equal("سالم محمد|فهد", String.Join("|", Query("Elnetra", "SELECT student_Name FROM st_student_Mgr ORDER BY student_id").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+            ' Added with إضافة and typed in.
+            Dim typed = Sub(student As String())
+                            f.Button3.PerformClick()
+                            For c = 0 To 3
+                                f.DataGridView1.CurrentRow.Cells(c).Value = student(c)
+                            Next
+                        End Sub
+            typed({"202", "فهد", "الثاني ثانوي", "1"})
+            typed({"203", "ماجد", "الثاني ثانوي", "1"})
+            Assert.Equal({"تم حفظ البيانات بنجاح "}, Dialogs(Sub() f.Button1.PerformClick()))
+            ' An id stored already is refused and not written again.
+            typed({"202", "فهد", "الثاني ثانوي", "1"})
+            Assert.Equal({"عفوا هذا الطالب موجود مسبقا يمكنك تحديث بياناته فقط  ", "تم حفظ البيانات بنجاح "}, Dialogs(Sub() f.Button1.PerformClick()))
+            Assert.Equal("سالم محمد|فهد|ماجد", String.Join("|", Query("Elnetra", "SELECT student_Name FROM st_student_Mgr ORDER BY student_id").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+            Assert.Equal(3, f.DataGridView1.Rows.Count)
             f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
             Dialogs(Sub() f.Button2.PerformClick())
-            Assert.Equal("202", Query("Elnetra", "SELECT student_id FROM st_student_Mgr").Rows.Cast(Of DataRow).Single()(0))
-            Assert.Equal(1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal("202|203", String.Join("|", Query("Elnetra", "SELECT student_id FROM st_student_Mgr ORDER BY student_id").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+            Assert.Equal(2, f.DataGridView1.Rows.Count)
         Finally
             imp.Close()
             f.Close()

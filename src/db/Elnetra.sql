@@ -1,4 +1,4 @@
--- Elnetra.mdb as SQLite: tables of DataSet1/ElnetraDataSet and the code's SQL, with the rows the program needs to start.
+-- Elnetra.mdb as SQLite: tables of DataSet1/ElnetraDataSet and the code's SQL, with the rows the program needs to start and the custody and expense items its registers pick from.
 
 CREATE TABLE B_student (
   student_id TEXT,
@@ -448,3 +448,18 @@ INSERT INTO Tab_Mrhalh (id_Mrhalh, Name_Mrhalh) VALUES
 
 INSERT INTO Tab_Home (Tab_id, alwzarh, aljehah, name_sch, name_teacher, name_teacher2, name_teacher3, name_manager, aam, MOSHREEF_name, MRhalh) VALUES
   (1, 'وزارة التعليم', 'إدارة التعليم', 'اسم المدرسة', 'اسم المعلم', 'اسم المعلم الثاني', 'اسم المعلم الثالث', 'اسم المدير', 'العام الدراسي', 'اسم المشرف', 1);
+
+INSERT INTO Tab_sgl_asnaf_ohad (alsnf) VALUES
+  ('كرة قدم'),
+  ('كرة سلة'),
+  ('كرة طائرة'),
+  ('شبكة طائرة'),
+  ('أقماع'),
+  ('صافرة'),
+  ('ساعة توقيت');
+
+INSERT INTO Tab_sgl_Banwd_Msroof (bnd) VALUES
+  ('أدوات رياضية'),
+  ('جوائز وهدايا'),
+  ('صيانة الملاعب'),
+  ('مستلزمات المسابقات');
