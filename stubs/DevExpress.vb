@@ -237,7 +237,7 @@ Namespace Global.DevExpress.XtraBars.Ribbon
             For Each tab As TabPage In TabPages
                 need = Math.Max(need, tab.Controls(0).GetPreferredSize(New Size(DisplayRectangle.Width, 0)).Height)
             Next
-            If need > 0 And Height - DisplayRectangle.Height + need <> Height Then Height = Height - DisplayRectangle.Height + need
+            If need > 0 And DisplayRectangle.Height <> need Then Height += need - DisplayRectangle.Height
         End Sub
     End Class
 
