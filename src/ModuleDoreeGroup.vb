@@ -96,7 +96,7 @@ Module ModuleDoreeGroup
 
             Dim x_2 As Integer = 0
             Dim p_s As Integer = dt_Doree2.Rows.Count
-            For i = 0 To dt_Doree2.Rows.Count - 2
+            For i = 0 To dt_Doree2.Rows.Count / 2 - 1
                 ' doree_type2 99 marks these matches as the input of the first cross-group round.
                 sql = "INSERT INTO Tab_DOREE_Group (Mobarah_id, Team_1, Team_2,aldor,group_team,doree_type2) VALUES (" & count_Doree2 & ",'" & "الفائز من المبارة رقم  [ " & dt_Doree2.Rows(x_2)(0) & " ]" & "','" & "الفائز من المبارة رقم  [ " & dt_Doree2.Rows(x_2 + 1)(0) & " ] ',2," & group2 & ",99);"
                 Dim cmd As New OleDbCommand(sql, connDoree)
