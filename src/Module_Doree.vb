@@ -91,7 +91,7 @@ Module Module_Doree
 
             connDoree.Close()
         Catch ex As Exception
-            ' Also receives errors from Mgloob_DoR_4, which has no Try of its own.
+            ' Also receives the errors of rounds 2, 3 and 4.
             MessageBox.Show(ex.Message)
         End Try
 
@@ -128,7 +128,7 @@ Module Module_Doree
             Next
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            Throw
         End Try
 
 
@@ -166,7 +166,7 @@ Module Module_Doree
             Next
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            Throw
         End Try
 
 
@@ -200,8 +200,8 @@ Module Module_Doree
             x_2 = x_2 + 2
         Next
 
-        ' Reached only when Mgloob_DoR_4 completes. Errors in rounds 2 and 3 are shown by their
-        ' own Catch and do not stop this.
+        ' Reached only when every round completes. An error in any round ends Mgloob_DoR_1,
+        ' whose Catch shows it.
         MessageBox.Show("تم عمل دوري خروج المغلوب من دور واحد ...... بنجاح ", "تنبية ", MessageBoxButtons.OK)
 
 
