@@ -2,8 +2,8 @@ Imports System.Data.OleDb
 
 Public Class XF_MONTKB_photo
     ''' <summary>
-    ''' Holds the path chosen through Button1. It stays empty until a file is picked, so saving
-    ''' before that stores an empty path.
+    ''' Holds the path chosen through Button1. Picking another student empties it, so saving
+    ''' before a file is picked stores an empty path.
     ''' </summary>
     Public Img_phach As String = ""
     Public Sub IMg_Student()
@@ -22,7 +22,7 @@ Public Class XF_MONTKB_photo
             da.Dispose()
             ' Reads only the first column of the first row. With no matching row, the indexing
             ' throws and the Catch below shows the message.
-            If table.AsEnumerable.ElementAtOrDefault(0)(0) <> "" Or table.AsEnumerable.ElementAtOrDefault(0)(0) <> Nothing Then
+            If Not IsDBNull(table.AsEnumerable.ElementAtOrDefault(0)(0)) AndAlso table.AsEnumerable.ElementAtOrDefault(0)(0) <> "" Then
                 prod = table.AsEnumerable.ElementAtOrDefault(0)(0)
                 PictureBox1.ImageLocation = prod.Trim
             Else
@@ -78,9 +78,9 @@ Public Class XF_MONTKB_photo
             ' 4. don't forget to dispose adapter when done
             da1.Dispose()
             ' 5. configure list to display data from the table
-            ListBox2.DataSource = table1
             ListBox2.DisplayMember = "name_stud"
             ListBox2.ValueMember = "ID_student"
+            ListBox2.DataSource = table1
 
         Catch ex As Exception
 
@@ -125,6 +125,7 @@ Public Class XF_MONTKB_photo
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
+        Img_phach = ""
         IMg_Student()
     End Sub
 

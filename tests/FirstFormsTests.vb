@@ -106,9 +106,12 @@ Public Class FirstFormsTests
             Assert.Equal(photo, f.PictureBox1.ImageLocation)
             Assert.Equal({"تم تحديث البيانات بنجاح "}, Dialogs(Sub() f.Button2.PerformClick()))
             Assert.Equal(photo, Query("Elnetra", "SELECT Image_1 FROM Tab_MONTGB WHERE ID_student = '12'").Rows(0)(0))
-            ' The box shows each player's own photo, and none once it is deleted.
+            ' The box shows each player's own photo, and none once it is deleted. Saving for the
+            ' next player does not give him the photo picked for the one before.
             f.ListBox2.SelectedValue = "11"
             Assert.Null(f.PictureBox1.Image)
+            Dialogs(Sub() f.Button2.PerformClick())
+            Assert.Equal("", Query("Elnetra", "SELECT Image_1 FROM Tab_MONTGB WHERE ID_student = '11'").Rows(0)(0))
             f.ListBox2.SelectedValue = "12"
             Assert.NotNull(f.PictureBox1.Image)
             Assert.Equal({"تم تحديث البيانات بنجاح "}, Dialogs(Sub() f.Button3.PerformClick()))
