@@ -34,8 +34,8 @@ Public Class XF_OLyAmr
             Dim Stclass As String = "SELECT ID_student, name_stud FROM Tab_MONTGB WHERE (((name_montkb)=?));"
 
             Dim dAdapter_Mmo As New OleDbDataAdapter(Stclass, connString)
-            ' With no team selected, SelectedValue is Nothing. The exception is swallowed and the
-            ' member list keeps its old rows.
+            ' With no team selected, SelectedValue is Nothing. On any failure the member list is
+            ' cleared so no previous team's members remain.
             dAdapter_Mmo.SelectCommand.Parameters.AddWithValue("?", ListBox1.SelectedValue.ToString)
 
             dAdapter_Mmo.Fill(tabl)
@@ -45,7 +45,10 @@ Public Class XF_OLyAmr
             ListBox2.DisplayMember = "name_stud"
             ListBox2.ValueMember = "ID_student"
         Catch ex As Exception
-
+            ListBox2.DataSource = Nothing
+            If ListBox1.SelectedValue IsNot Nothing Then
+                MessageBox.Show(ex.Message)
+            End If
         End Try
     End Sub
     Public Sub Lod_MoNTKB()
@@ -86,6 +89,9 @@ Public Class XF_OLyAmr
         To_date_v = DateTimePicker2.Value.ToString("yyyy/MM/dd")
         Dim Strtybb As String = "SELECT * FROM Tab_MONTGB WHERE (((name_montkb)=?) AND ((ID_student)=?));"
 
+        If ListBox2.SelectedValue Is Nothing Then
+            Return
+        End If
         MyPrintReport(Strtybb, "Rep_MONTKB_MofgtWlyamr.rdlc", New Object() {ListBox1.Text, ListBox2.SelectedValue.ToString})
     End Sub
 

@@ -141,6 +141,9 @@ Public Class FirstFormsTests
             Assert.Contains("IN_date = 2024/10/01", report)
             Assert.Contains("Data set DataSet1: 2 rows", report)
             Assert.Contains("سالم", report)
+            ' With no player picked, the one-player print does nothing.
+            f.ListBox2.SelectedIndex = -1
+            Assert.Empty(print(f.Button1))
             f.ListBox2.SelectedValue = "12"
             Assert.Single(print(f.Button1))
             Assert.Contains("Data set DataSet1: 1 rows", report)
