@@ -299,7 +299,7 @@ Public Class FirstFormsTests
                 End Sub)
             Assert.Equal({"نماذج", "نماذج"}, folders)
             Assert.Equal({"سجل الحضور.txt"}, files)
-            Assert.Equal({"Dco\SGL\نماذج\سجل الحضور.txt"}, Opened(log, 1))
+            Assert.Equal({Application.StartupPath & "\Dco\SGL\نماذج\سجل الحضور.txt"}, Opened(log, 1))
         Finally
             Directory.Delete(dco, True)
             Environment.SetEnvironmentVariable("MIVATRA_OPENED", Nothing)
