@@ -2,7 +2,7 @@ Public Class XF_GM_photStudent
     ''' <summary>
     ''' What XF_MONTKB_photo does for the teams' players in Tab_MONTGB, for the groups' members in
     ''' Tab_LIGAN: only the photo's file path is kept, in Image_1. Img_phach holds the path picked
-    ''' through Button1 until it is saved.
+    ''' through Button1 until it is saved or another member is picked.
     ''' </summary>
     Public Img_phach As String = ""
 
@@ -59,6 +59,7 @@ Public Class XF_GM_photStudent
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
+        Img_phach = ""
         IMg_Student()
     End Sub
 

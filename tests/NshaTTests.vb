@@ -115,8 +115,12 @@ Public Class NshaTTests
             ' The first member's photo shows as the form opens, with no error.
             Assert.Empty(Dialogs(Sub() f.Show()))
             Assert.NotNull(f.PictureBox1.Image)
+            ' A path picked for one member is not saved for the next.
+            f.Img_phach = photo
             f.ListBox2.SelectedValue = "2"
             Assert.Null(f.PictureBox1.Image)
+            Dialogs(Sub() f.Button2.PerformClick())
+            Assert.Equal("", Query("Elnetra", "SELECT Image_1 FROM Tab_LIGAN WHERE ID_student = '2'").Rows(0)(0))
             Assert.Contains("تم تحديث البيانات بنجاح ", Dialogs(Sub() f.Update_IMge(photo)))
             Assert.NotNull(f.PictureBox1.Image)
             Assert.Equal({photo, photo}, Query("Elnetra", "SELECT Image_1 FROM Tab_LIGAN ORDER BY ID_student").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
