@@ -1,4 +1,0 @@
-Partial Class Dev_Form1
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
