@@ -27,7 +27,7 @@ Public Class XF_SGL_Doc
     End Sub
 
     Private Sub ListBox2_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ListBox2.MouseDoubleClick
-        open_me(Application.StartupPath & "\" & "Dco\SGL\" & ListBox1.Text & "\" & ListBox2.Text)
+        open_me(Application.StartupPath & "\Dco\SGL\" & ListBox1.Text & "\" & ListBox2.Text)
     End Sub
 
     Private Sub XF_SGL_Doc_Load(sender As Object, e As EventArgs) Handles Me.Load
