@@ -1,5 +1,8 @@
 Imports System.Data.OleDb
 Public Class XF_Data_Studnet
+    ' The ID of the student shown in the fields, as picked, saved or updated; empty after Clear.
+    ' Update and delete find the row by it, so a changed ID box renames that student.
+    Dim Picked_id As String = ""
     Sub Lod_DataGridviwe()
         Try
             Dim dt As DataTable = New DataTable
@@ -29,7 +32,7 @@ Public Class XF_Data_Studnet
         Try
             Dim Delet As String = "DELETE * FROM st_student WHERE (((student_id)=?));"
             Dim Cmd As OleDbCommand = New OleDbCommand(Delet, conn)
-            Cmd.Parameters.AddWithValue("?", TextStudent_id.Text)
+            Cmd.Parameters.AddWithValue("?", If(Picked_id = "", TextStudent_id.Text, Picked_id))
             ' If a command throws, Close is skipped and conn stays open. This check stops the next
             ' call from opening it a second time.
             If conn.State = ConnectionState.Closed Then conn.Open()
@@ -44,8 +47,8 @@ Public Class XF_Data_Studnet
     Sub Update_Table()
         Try
             ' OLE DB ignores parameter names and binds by position, so the seven values below must
-            ' follow the placeholders in order. The last one, used in the WHERE clause, comes from
-            ' the same ID box as the first.
+            ' follow the placeholders in order. The last one, used in the WHERE clause, is the
+            ' picked student's ID, or the ID box when none is picked.
             Dim Update As String = "UPDATE st_student SET student_id =?, student_Name = ?, Gnc = ?, SAF=?, fsl= ?, student_Date =? WHERE (((student_id)=?));"
             Dim Cmd As OleDbCommand = New OleDbCommand(Update, conn)
             Cmd.Parameters.AddWithValue("?", TextStudent_id.Text)
@@ -54,10 +57,11 @@ Public Class XF_Data_Studnet
             Cmd.Parameters.AddWithValue("?", CombSAF.Text)
             Cmd.Parameters.AddWithValue("?", TextFSL.Text)
             Cmd.Parameters.AddWithValue("?", DateTimePicker1.Value.ToString("yyyy/MM/dd"))
-            Cmd.Parameters.AddWithValue("?", TextStudent_id.Text)
+            Cmd.Parameters.AddWithValue("?", If(Picked_id = "", TextStudent_id.Text, Picked_id))
             If conn.State = ConnectionState.Closed Then conn.Open()
             Cmd.ExecuteNonQuery()
             conn.Close()
+            Picked_id = TextStudent_id.Text
             MessageBox.Show("تم تحديث البيانات بنجاح ", "تنبية ", MessageBoxButtons.OK)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -81,12 +85,15 @@ Public Class XF_Data_Studnet
         Cmd.Parameters.AddWithValue("?", TextFSL.Text)
         Cmd.Parameters.AddWithValue("?", TextGnsyh.Text)
         Cmd.Parameters.AddWithValue("?", DateTimePicker1.Value.ToString("yyyy/MM/dd"))
-        ' This method has no Try, so a failing insert throws into Button1_Click and the reloads
-        ' there are skipped.
-        If conn.State = ConnectionState.Closed Then conn.Open()
-        Cmd.ExecuteNonQuery()
-        conn.Close()
-        MessageBox.Show("تم حفظ البيانات بنجاح ", "تنبية ", MessageBoxButtons.OK)
+        Try
+            If conn.State = ConnectionState.Closed Then conn.Open()
+            Cmd.ExecuteNonQuery()
+            conn.Close()
+            Picked_id = TextStudent_id.Text
+            MessageBox.Show("تم حفظ البيانات بنجاح ", "تنبية ", MessageBoxButtons.OK)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Sub Lod_SAF()
@@ -141,13 +148,15 @@ Public Class XF_Data_Studnet
         Try
 
             ' When a click leaves no row selected, SelectedRows.Item(0) throws. The empty Catch
-            ' ignores it, and fields after a failing line keep their old values.
-            TextStudent_id.Text = DataGridView1.Item(0, DataGridView1.SelectedRows.Item(0).Index).Value
-            TextStudent_N.Text = DataGridView1.Item(1, DataGridView1.SelectedRows.Item(0).Index).Value
+            ' ignores it, and the fields keep the student they show. An empty cell gives an empty
+            ' field, and a missing or unreadable date gives today's, as Clear does.
+            TextStudent_id.Text = DataGridView1.Item(0, DataGridView1.SelectedRows.Item(0).Index).Value & ""
+            Picked_id = TextStudent_id.Text
+            TextStudent_N.Text = DataGridView1.Item(1, DataGridView1.SelectedRows.Item(0).Index).Value & ""
             CombSAF.SelectedValue = DataGridView1.Item(2, DataGridView1.SelectedRows.Item(0).Index).Value
             TextFSL.Text = DataGridView1.Item(3, DataGridView1.SelectedRows.Item(0).Index).Value
-            TextGnsyh.Text = DataGridView1.Item(4, DataGridView1.SelectedRows.Item(0).Index).Value
-            DateTimePicker1.Value = DataGridView1.Item(5, DataGridView1.SelectedRows.Item(0).Index).Value
+            TextGnsyh.Text = DataGridView1.Item(4, DataGridView1.SelectedRows.Item(0).Index).Value & ""
+            DateTimePicker1.Value = If(IsDate(DataGridView1.Item(5, DataGridView1.SelectedRows.Item(0).Index).Value), DataGridView1.Item(5, DataGridView1.SelectedRows.Item(0).Index).Value, Date.Today)
         Catch ex As Exception
         End Try
     End Sub
@@ -160,6 +169,7 @@ Public Class XF_Data_Studnet
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         TextFSL.Text = ""
         TextStudent_id.Text = ""
+        Picked_id = ""
         TextStudent_N.Text = ""
         CombSAF.SelectedItem = ""
         TextGnsyh.Text = ""

@@ -56,18 +56,26 @@ Public Class FirstFormsTests
             ' The same id again is refused.
             Assert.Equal({"عفوا هذا الطالب موجود مسبقا يمكنك تحديث بياناته فقط  "}, Dialogs(Sub() f.Button1.PerformClick()))
             Assert.Equal(2, Query("Elnetra", "SELECT * FROM st_student").Rows.Count)
-            ' Picking the row fills the fields; the name is changed and saved.
+            ' Picking the row fills the fields; the id and name are changed and saved.
             f.TextStudent_N.Text = ""
             f.DataGridView1.CurrentCell = f.DataGridView1(0, 0)
             Raise(f.DataGridView1, "OnClick", EventArgs.Empty)
             Assert.Equal({"1001", "أحمد", "الصف الأول", "2"}, {f.TextStudent_id.Text, f.TextStudent_N.Text, f.CombSAF.Text, f.TextFSL.Text})
+            f.TextStudent_id.Text = "1002"
             f.TextStudent_N.Text = "أحمد علي"
             Assert.Equal("تم تحديث البيانات بنجاح ", SayingYes(Sub() f.Button2.PerformClick()).Last())
-            Assert.Equal({"1001|أحمد علي|الصف الأول|2|سعودي|2015/03/04"}, Rows(f.DataGridView1, 0, 1, 2, 3, 4, 5))
+            Assert.Equal({"1002|أحمد علي|الصف الأول|2|سعودي|2015/03/04"}, Rows(f.DataGridView1, 0, 1, 2, 3, 4, 5))
             Assert.Equal("تم حذف البيانات بنجاح ", SayingYes(Sub() f.Button3.PerformClick()).Last())
             Assert.Empty(Rows(f.DataGridView1, 0))
+            Execute("Elnetra", "INSERT INTO st_student (student_id, student_Name, SAF, fsl, Gnc, student_Date) VALUES ('7', 'بدر', 'الصف الأول', '3', NULL, '')")
             f.TextFSL.Text = "3"
-            Assert.Equal({"9|سعد"}, Rows(f.DataGridView1, 0, 1))
+            Assert.Equal({"7|بدر", "9|سعد"}, Rows(f.DataGridView1, 0, 1))
+            ' A student with no nationality or date, picked after another, shows neither of his.
+            For Each r In {1, 0}
+                f.DataGridView1.CurrentCell = f.DataGridView1(0, r)
+                Raise(f.DataGridView1, "OnClick", EventArgs.Empty)
+            Next
+            Assert.Equal({"7", "", Date.Today.ToString()}, {f.TextStudent_id.Text, f.TextGnsyh.Text, f.DateTimePicker1.Value.Date.ToString()})
             f.Button4.PerformClick()
             Assert.Equal({"", "", "", ""}, {f.TextStudent_id.Text, f.TextStudent_N.Text, f.TextFSL.Text, f.TextGnsyh.Text})
         Finally
