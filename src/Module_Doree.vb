@@ -34,14 +34,16 @@ Module Module_Doree
 
 
             Dim x_2 As Integer = 0
+            ' Read before the loop, as Update_dt_team adds rows to dt_Teams.
+            Dim n_Teams As Integer = dt_Teams.Rows.Count
 
             ' With no teams nothing is inserted, and no later round or success message follows.
             If dt_Teams.Rows.Count = 0 Then
                 Exit Sub
             End If
             ' Integer division pairs rows 0-1, 2-3 and so on. With 9 teams, 4 matches are made and
-            ' the ninth team gets none. The bound is evaluated once, so rows that Update_dt_team
-            ' adds do not change the match count.
+            ' the ninth team meets the placeholder after them. The bound is evaluated once, so rows
+            ' that Update_dt_team adds do not change the match count.
             For i = 0 To dt_Teams.Rows.Count \ 2 - 1
                 ' OleDb parameters are positional, so they must be added in the order of the two ?
                 ' marks.
@@ -79,6 +81,7 @@ Module Module_Doree
 
                 x_2 = x_2 + 2
             Next
+            If n_Teams Mod 2 = 1 And n_Teams > 1 Then Mgloob_DoR_Odd(dt_Teams.Rows(x_2)(1).ToString(), 1)
 
             '=========================================== 
 
@@ -111,8 +114,8 @@ Module Module_Doree
 
             Dim x_2 As Integer = 0
 
-            ' There is no ORDER BY, so pairs follow the order the rows come back. An odd number of
-            ' round-1 matches leaves the last one out of round 2.
+            ' There is no ORDER BY, so pairs follow the order the rows come back. With an odd number
+            ' of round-1 matches, the last one's winner meets the placeholder.
             For i = 0 To dt_Doree.Rows.Count \ 2 - 1
                 sql = "INSERT INTO Tab_DOREE (Mobarah_id, Team_1, Team_2,aldor) VALUES (" & count_Doree & ",'الفائز من المبارة رقم  [ " & dt_Doree.Rows(x_2)(0) & " ]','الفائز من المبارة رقم  [ " & dt_Doree.Rows(x_2 + 1)(0) & " ] ',2);"
                 Dim cmd As New OleDbCommand(sql, connDoree)
@@ -126,6 +129,7 @@ Module Module_Doree
 
                 x_2 = x_2 + 2
             Next
+            If dt_Doree.Rows.Count Mod 2 = 1 And dt_Doree.Rows.Count > 1 Then Mgloob_DoR_Odd("الفائز من المبارة رقم  [ " & dt_Doree.Rows(x_2)(0) & " ]", 2)
 
         Catch ex As Exception
             Throw
@@ -164,6 +168,7 @@ Module Module_Doree
 
                 x_2 = x_2 + 2
             Next
+            If dt_Doree_3.Rows.Count Mod 2 = 1 And dt_Doree_3.Rows.Count > 1 Then Mgloob_DoR_Odd("الفائز من المبارة رقم  [ " & dt_Doree_3.Rows(x_2)(0) & " ]", 3)
 
         Catch ex As Exception
             Throw
@@ -199,6 +204,7 @@ Module Module_Doree
 
             x_2 = x_2 + 2
         Next
+        If dt_Doree.Rows.Count Mod 2 = 1 And dt_Doree.Rows.Count > 1 Then Mgloob_DoR_Odd("الفائز من المبارة رقم  [ " & dt_Doree.Rows(x_2)(0) & " ]", 4)
 
         ' Reached only when every round completes. An error in any round ends Mgloob_DoR_1,
         ' whose Catch shows it.
@@ -207,6 +213,22 @@ Module Module_Doree
 
     End Sub
 
+
+    ' The one left unpaired in a round, a team or a match's winner, meets the placeholder, as in
+    ' Mgloob_DoR_3_group_one, so the next round pairs its winner.
+    Sub Mgloob_DoR_Odd(ByVal Team_1 As String, ByVal aldor As Integer)
+        Dim cmd As New OleDbCommand("INSERT INTO Tab_DOREE (Mobarah_id, Team_1, Team_2,aldor) VALUES (?,?,'  [  ي  ] ',?);", connDoree)
+        cmd.Parameters.AddWithValue("@Mobarah_id", count_Doree)
+        cmd.Parameters.AddWithValue("@Team_1", Team_1)
+        cmd.Parameters.AddWithValue("@aldor", aldor)
+
+        If connDoree.State = ConnectionState.Closed Then connDoree.Open()
+        cmd.ExecuteNonQuery()
+
+        connDoree.Close()
+
+        count_Doree = count_Doree + 1
+    End Sub
 
     Sub Refresh_Tab_Team()
 

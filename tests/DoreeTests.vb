@@ -51,13 +51,12 @@ Public Class DoreeTests
     End Sub
 
     <Fact>
-    Public Sub NoTeamGivesNoMatchAndANinthTeamIsLeftOut()
+    Public Sub NoTeamGivesNoMatchAndTheOneLeftUnpairedMeetsThePlaceholder()
         FreshDatabases()
         Assert.Empty(Knockout(0))
-        Dim shown As String() = Knockout(9)
-        Assert.Equal(7, shown.Length)
-        Assert.Equal("4|T7|T8|1", shown(3))
-        Assert.DoesNotContain(shown, Function(s) s.Contains("T9"))
+        ' 9 teams: the ninth, then the winners of matches 5 and 8, are each one too many.
+        Assert.Equal({"1|T1|T2|1", "2|T3|T4|1", "3|T5|T6|1", "4|T7|T8|1", "5|T9|[  ي  ]|1",
+                      "6|W1|W2|2", "7|W3|W4|2", "8|W5|[  ي  ]|2", "9|W6|W7|3", "10|W8|[  ي  ]|3", "11|W9|W10|4"}, Knockout(9))
     End Sub
 
     ' Groups of four teams typed into XDoree_group, the build pressed (twice, as a rebuild), and
